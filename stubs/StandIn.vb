@@ -24,7 +24,7 @@ Public Module StandIn
     ''' <summary>Starts answering on prefix from a background thread; closing the listener stops it.</summary>
     Public Function Start(ByVal prefix As String) As HttpListener
         Dim data As New DataSet()
-        data.ReadXml(Path.Combine(Path.GetDirectoryName(GetType(StandIn).Assembly.Location), "banben.xml"))
+        data.ReadXml(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "banben.xml"))
         data.Tables("banben").PrimaryKey = {data.Tables("banben").Columns("name")}
         Dim listener As New HttpListener()
         listener.Prefixes.Add(prefix)
