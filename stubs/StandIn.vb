@@ -53,7 +53,7 @@ Public Module StandIn
         If Array.IndexOf(LicenceOperations, operation) >= 0 Then
             fault = "The stand-in refuses " & operation & "."
         ElseIf operation <> "Update" Then
-            If operation.EndsWith("banben") Then row = data.Tables("banben").Rows.Find(operation)
+            row = data.Tables("banben").Rows.Find(operation)
             If row Is Nothing Then fault = "The stand-in holds no version number for " & operation & "."
         End If
         Dim body As New MemoryStream()
